@@ -10,13 +10,13 @@ Public Class Form1
         wWeb.GoBack()
         ' Navigation is asynchronous, so Url here can still be the page being left.
         ' DocumentCompleted rewrites the box once the earlier page has loaded.
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub cmdForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdForward.Click
         ' As with Back, GoForward does nothing and returns False when already at the newest page.
         wWeb.GoForward()
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
@@ -31,9 +31,10 @@ Public Class Form1
     Private Sub cmdHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHome.Click
         wWeb.Navigate("http://www.onlinescripture.com/")
         ' Navigate returns before the new page arrives, so this first fills the box with whatever
-        ' Url holds at that moment. The DocumentCompleted handler then replaces it with the loaded
+        ' Url holds at that moment: Nothing, shown as an empty box, until the first page has arrived.
+        ' The DocumentCompleted handler then replaces it with the loaded
         ' address. Every link handler below follows this same two-step pattern.
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
@@ -80,7 +81,7 @@ Public Class Form1
 
     Private Sub KidsMivoBexWebsiteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KidsMivoBexWebsiteToolStripMenuItem.Click
         wWeb.Navigate("http://www.family-portal.example")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -89,57 +90,57 @@ Public Class Form1
     ''' </summary>
     Private Sub btnBlueLetterBible_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBlueLetterBible.Click
         wWeb.Navigate("http://www.blueletterbible.org/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnCommentaries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCommentaries.Click
         wWeb.Navigate("http://www.biblestudytools.net/Commentaries/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnConcordances_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConcordances.Click
         wWeb.Navigate("http://www.biblestudytools.net/Concordances/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnDictionaries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDictionaries.Click
         wWeb.Navigate("http://www.biblestudytools.net/Dictionaries/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnEncyclopedias_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEncyclopedias.Click
         wWeb.Navigate("http://www.biblestudytools.net/Encyclopedias/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnLexicons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLexicons.Click
         wWeb.Navigate("http://www.biblestudytools.net/Lexicons/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHistory.Click
         wWeb.Navigate("http://www.biblestudytools.net/History/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnSermonSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSermonSearch.Click
         wWeb.Navigate("http://www.sermonsearch.com/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnBillyGraham_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBillyGraham.Click
         wWeb.Navigate("http://www.billygraham.org/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnPromiseKeepers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPromiseKeepers.Click
         wWeb.Navigate("http://www.promisekeepers.org/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub btnChristianAnswers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChristianAnswers.Click
         wWeb.Navigate("http://www.christiananswers.net/")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub AboutKidsMivoBexWikiversityBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutKidsMivoBexWikiversityBrowserToolStripMenuItem.Click
@@ -157,7 +158,7 @@ Public Class Form1
 
     Private Sub GlossopediaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         wWeb.Navigate("http://www.globio.org/glossopedia/default.aspx?gclid=CPOtmeKQrJUCFSXNIgodEFn7ag")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -167,42 +168,42 @@ Public Class Form1
     ''' </summary>
     Private Sub GenesisStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Genesis.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/gen1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ExodusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exodus.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/exo1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub LeviticusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Leviticus.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/lev1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub NumbersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numbers.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/num1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub DeuteronomyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Deuteronomy.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/deu1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JoshuaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Joshua.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/josh1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JudgesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Judges.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/judg1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub RuthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ruth.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/ruth1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
 
@@ -214,22 +215,22 @@ Public Class Form1
     ''' </summary>
     Private Sub SamuelToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamuelToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1sam1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub SamuelToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamuelToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2sam1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub KingsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1ki1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub KingsToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2ki1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -238,78 +239,78 @@ Public Class Form1
     ''' </summary>
     Private Sub ChroniclesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1chr1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ChroniclesToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2chr1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub EzraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EzraToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/ezra1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub NehemiahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NehemiahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/neh1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub EstherToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstherToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/est1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JobToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JobToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/job1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub PsalmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PsalmsToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/psa1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ProverbsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProverbsToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/prov1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub EcclesiastesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EcclesiastesToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/eccl1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub SongOfSolomonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SongOfSolomonToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/song1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub IsaiahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IsaiahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/isa1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JeremiahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JeremiahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/jer1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub LamentationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LamentationsToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/lam1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
 
     Private Sub EzekielToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EzekielToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/ezek1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub DanielToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DanielToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/dan1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -319,76 +320,76 @@ Public Class Form1
     ''' </summary>
     Private Sub HoseaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoseaToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/hosea1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JoelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JoelToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/joel1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
     Private Sub AmosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmosToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/amos1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ObadiahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ObadiahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/oba1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JonahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JonahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/jonah1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub MicahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MicahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/micah1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub NahumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NahumToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/nahum1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub HabakkukToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HabakkukToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/hab1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ZephaniahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZephaniahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/zep1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub HaggaiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HaggaiToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/hag1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ZechariahToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZechariahToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/zec1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub MalachiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MalachiToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/mal1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
     Private Sub MatthewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatthewToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/mat1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub MarkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/mark1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
 
     End Sub
 
     Private Sub LukeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LukeToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/luke1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -397,17 +398,17 @@ Public Class Form1
     ''' </summary>
     Private Sub JohnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/john1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ActsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActsToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/acts1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub RomansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RomansToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/rom1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -416,32 +417,32 @@ Public Class Form1
     ''' </summary>
     Private Sub CorinthiansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1cor1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub CorinthiansToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem4.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2cor1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub GalatiansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GalatiansToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/gal1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub EphesiansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EphesiansToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/eph1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub PhilippiansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhilippiansToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/phil1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ColossiansToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColossiansToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/col1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -450,52 +451,52 @@ Public Class Form1
     ''' </summary>
     Private Sub ThessaloniansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1th1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub ThessaloniansToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2th1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub TimothyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1tim1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub TimothyToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2tim1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub TitusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitusToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/titus1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub PhilemonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhilemonToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/phile1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub HebrewsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HebrewsToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/heb1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JamesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JamesToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/james1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub PeterToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1pet1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub PeterToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2pet1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     ''' <summary>
@@ -504,27 +505,27 @@ Public Class Form1
     ''' </summary>
     Private Sub JohnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1john1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JohnToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2john1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub JohnToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem3.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/3john1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
    
     Private Sub JudeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JudeToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/jude1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub RevelationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RevelationToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/rev1.html")
-        cboURL.Text = wWeb.Url.ToString
+        cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -98,6 +98,13 @@ Public Class Form1Tests
         WaitFor(Function() Box.Text <> Home)
         Click("cmdHome")
         Assert.That(WaitFor(Function() Box.Text = Home), Box.Text)
+
+        ' Clicked at once, while the first page is still on its way and the browser has no address.
+        form.Dispose()
+        form = New Form1
+        form.Show()
+        Click("cmdHome")
+        Assert.That(WaitFor(Function() Box.Text = Home), Box.Text)
     End Sub
 
     <Test()> _
