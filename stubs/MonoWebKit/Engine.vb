@@ -9,6 +9,7 @@ Public Class Engine
     Private Const MaxProgress As Integer = 100
     Private ReadOnly history As New List(Of String)
     Private index As Integer = -1
+    Private shown As Integer = -1
     Private ReadOnly page As New Page
     Private ReadOnly pageProxy As IDocument = DirectCast(Forwarder.Create(GetType(IDocument), page), IDocument)
     Private ReadOnly navigationProxy As INavigation = DirectCast(Forwarder.Create(GetType(INavigation), Me), INavigation)
@@ -74,9 +75,13 @@ Public Class Engine
         If index >= 0 Then StartLoad()
     End Sub
 
-    ''' <summary>Halts a load not yet finished: it never completes.</summary>
+    ''' <summary>
+    ''' Halts a load not yet finished: it never completes. Stopped before it was committed, the entry
+    ''' shown stays the current one, as Reload, Back and Forward go from there.
+    ''' </summary>
     Public Sub [Stop]()
         loader.Stop()
+        If stage < 2 Then index = shown
     End Sub
 
     ''' <summary>
@@ -107,6 +112,7 @@ Public Class Engine
                 RaiseEvent LoadStarted(Me, New LoadStartedEventArgs(address, ""))
             Case 2
                 page.Url = address
+                shown = index
                 RaiseEvent LoadCommited(Me, New LoadCommitedEventArgs(address))
             Case 3, 4
                 RaiseEvent ProgressChanged(Me, New ProgressChangedEventArgs((stage - 2) * MaxProgress \ 2, MaxProgress))

@@ -155,6 +155,11 @@ Public Class Form1Tests
         Settle()
         Assert.That(completed, [Is].EqualTo(0))
         Assert.That(Box.Text, [Is].EqualTo(Home))
+
+        ' Refresh then reloads the page shown, not the one stopped.
+        Click("cmdRefresh")
+        Assert.That(WaitFor(Function() completed = 1), "reloaded")
+        Assert.That(Box.Text, [Is].EqualTo(Home))
     End Sub
 
     <Test()> _
