@@ -29,7 +29,7 @@ Partial Class Form1
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutKidsMivoBexWikiversityBrowserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KidsMivoBexWebsiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MoreEncyclopediasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OldTestamentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Genesis = New System.Windows.Forms.ToolStripMenuItem
         Me.Exodus = New System.Windows.Forms.ToolStripMenuItem
         Me.Leviticus = New System.Windows.Forms.ToolStripMenuItem
@@ -60,7 +60,7 @@ Partial Class Form1
         Me.LamentationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EzekielToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DanielToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewTestamentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OldTestamentContToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HoseaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.JoelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AmosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -73,7 +73,7 @@ Partial Class Form1
         Me.HaggaiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ZechariahToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MalachiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.NewTestamentToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.NewTestamentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MatthewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MarkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LukeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -137,7 +137,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem, Me.MoreEncyclopediasToolStripMenuItem, Me.NewTestamentToolStripMenuItem, Me.NewTestamentToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.HelpToolStripMenuItem, Me.OldTestamentToolStripMenuItem, Me.OldTestamentContToolStripMenuItem, Me.NewTestamentToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(967, 24)
@@ -176,12 +176,12 @@ Partial Class Form1
         Me.KidsMivoBexWebsiteToolStripMenuItem.Size = New System.Drawing.Size(255, 22)
         Me.KidsMivoBexWebsiteToolStripMenuItem.Text = "&Kids MivoBex Website"
         '
-        'MoreEncyclopediasToolStripMenuItem
+        'OldTestamentToolStripMenuItem
         '
-        Me.MoreEncyclopediasToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Genesis, Me.Exodus, Me.Leviticus, Me.Numbers, Me.Deuteronomy, Me.Joshua, Me.Judges, Me.Ruth, Me.Samuels, Me.KingsToolStripMenuItem, Me.ChroniclesToolStripMenuItem, Me.EzraToolStripMenuItem, Me.NehemiahToolStripMenuItem, Me.EstherToolStripMenuItem, Me.JobToolStripMenuItem, Me.PsalmsToolStripMenuItem, Me.ProverbsToolStripMenuItem, Me.EcclesiastesToolStripMenuItem, Me.SongOfSolomonToolStripMenuItem, Me.IsaiahToolStripMenuItem, Me.JeremiahToolStripMenuItem, Me.LamentationsToolStripMenuItem, Me.EzekielToolStripMenuItem, Me.DanielToolStripMenuItem})
-        Me.MoreEncyclopediasToolStripMenuItem.Name = "MoreEncyclopediasToolStripMenuItem"
-        Me.MoreEncyclopediasToolStripMenuItem.Size = New System.Drawing.Size(97, 20)
-        Me.MoreEncyclopediasToolStripMenuItem.Text = "&Old Testament"
+        Me.OldTestamentToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Genesis, Me.Exodus, Me.Leviticus, Me.Numbers, Me.Deuteronomy, Me.Joshua, Me.Judges, Me.Ruth, Me.Samuels, Me.KingsToolStripMenuItem, Me.ChroniclesToolStripMenuItem, Me.EzraToolStripMenuItem, Me.NehemiahToolStripMenuItem, Me.EstherToolStripMenuItem, Me.JobToolStripMenuItem, Me.PsalmsToolStripMenuItem, Me.ProverbsToolStripMenuItem, Me.EcclesiastesToolStripMenuItem, Me.SongOfSolomonToolStripMenuItem, Me.IsaiahToolStripMenuItem, Me.JeremiahToolStripMenuItem, Me.LamentationsToolStripMenuItem, Me.EzekielToolStripMenuItem, Me.DanielToolStripMenuItem})
+        Me.OldTestamentToolStripMenuItem.Name = "OldTestamentToolStripMenuItem"
+        Me.OldTestamentToolStripMenuItem.Size = New System.Drawing.Size(97, 20)
+        Me.OldTestamentToolStripMenuItem.Text = "&Old Testament"
         '
         'Genesis
         '
@@ -366,12 +366,12 @@ Partial Class Form1
         Me.DanielToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.DanielToolStripMenuItem.Text = "Daniel"
         '
-        'NewTestamentToolStripMenuItem
+        'OldTestamentContToolStripMenuItem
         '
-        Me.NewTestamentToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoseaToolStripMenuItem, Me.JoelToolStripMenuItem, Me.AmosToolStripMenuItem, Me.ObadiahToolStripMenuItem, Me.JonahToolStripMenuItem, Me.MicahToolStripMenuItem, Me.NahumToolStripMenuItem, Me.HabakkukToolStripMenuItem, Me.ZephaniahToolStripMenuItem, Me.HaggaiToolStripMenuItem, Me.ZechariahToolStripMenuItem, Me.MalachiToolStripMenuItem})
-        Me.NewTestamentToolStripMenuItem.Name = "NewTestamentToolStripMenuItem"
-        Me.NewTestamentToolStripMenuItem.Size = New System.Drawing.Size(132, 20)
-        Me.NewTestamentToolStripMenuItem.Text = "Old &Testament (cont)"
+        Me.OldTestamentContToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoseaToolStripMenuItem, Me.JoelToolStripMenuItem, Me.AmosToolStripMenuItem, Me.ObadiahToolStripMenuItem, Me.JonahToolStripMenuItem, Me.MicahToolStripMenuItem, Me.NahumToolStripMenuItem, Me.HabakkukToolStripMenuItem, Me.ZephaniahToolStripMenuItem, Me.HaggaiToolStripMenuItem, Me.ZechariahToolStripMenuItem, Me.MalachiToolStripMenuItem})
+        Me.OldTestamentContToolStripMenuItem.Name = "OldTestamentContToolStripMenuItem"
+        Me.OldTestamentContToolStripMenuItem.Size = New System.Drawing.Size(132, 20)
+        Me.OldTestamentContToolStripMenuItem.Text = "Old &Testament (cont)"
         '
         'HoseaToolStripMenuItem
         '
@@ -445,12 +445,12 @@ Partial Class Form1
         Me.MalachiToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.MalachiToolStripMenuItem.Text = "Malachi"
         '
-        'NewTestamentToolStripMenuItem1
+        'NewTestamentToolStripMenuItem
         '
-        Me.NewTestamentToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MatthewToolStripMenuItem, Me.MarkToolStripMenuItem, Me.LukeToolStripMenuItem, Me.JohnToolStripMenuItem, Me.ActsToolStripMenuItem, Me.RomansToolStripMenuItem, Me.CorinthiansToolStripMenuItem, Me.GalatiansToolStripMenuItem, Me.EphesiansToolStripMenuItem, Me.PhilippiansToolStripMenuItem, Me.ColossiansToolStripMenuItem, Me.ThessaloniansToolStripMenuItem, Me.TimothyToolStripMenuItem, Me.TitusToolStripMenuItem, Me.PhilemonToolStripMenuItem, Me.HebrewsToolStripMenuItem, Me.JamesToolStripMenuItem, Me.PeterToolStripMenuItem, Me.JohnsToolStripMenuItem, Me.JudeToolStripMenuItem, Me.RevelationToolStripMenuItem})
-        Me.NewTestamentToolStripMenuItem1.Name = "NewTestamentToolStripMenuItem1"
-        Me.NewTestamentToolStripMenuItem1.Size = New System.Drawing.Size(102, 20)
-        Me.NewTestamentToolStripMenuItem1.Text = "&New Testament"
+        Me.NewTestamentToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MatthewToolStripMenuItem, Me.MarkToolStripMenuItem, Me.LukeToolStripMenuItem, Me.JohnToolStripMenuItem, Me.ActsToolStripMenuItem, Me.RomansToolStripMenuItem, Me.CorinthiansToolStripMenuItem, Me.GalatiansToolStripMenuItem, Me.EphesiansToolStripMenuItem, Me.PhilippiansToolStripMenuItem, Me.ColossiansToolStripMenuItem, Me.ThessaloniansToolStripMenuItem, Me.TimothyToolStripMenuItem, Me.TitusToolStripMenuItem, Me.PhilemonToolStripMenuItem, Me.HebrewsToolStripMenuItem, Me.JamesToolStripMenuItem, Me.PeterToolStripMenuItem, Me.JohnsToolStripMenuItem, Me.JudeToolStripMenuItem, Me.RevelationToolStripMenuItem})
+        Me.NewTestamentToolStripMenuItem.Name = "NewTestamentToolStripMenuItem"
+        Me.NewTestamentToolStripMenuItem.Size = New System.Drawing.Size(102, 20)
+        Me.NewTestamentToolStripMenuItem.Text = "&New Testament"
         '
         'MatthewToolStripMenuItem
         '
@@ -945,7 +945,7 @@ Partial Class Form1
     Friend WithEvents btnConcordances As System.Windows.Forms.Button
     Friend WithEvents btnCommentaries As System.Windows.Forms.Button
     Friend WithEvents btnBlueLetterBible As System.Windows.Forms.Button
-    Friend WithEvents MoreEncyclopediasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OldTestamentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Genesis As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Exodus As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Leviticus As System.Windows.Forms.ToolStripMenuItem
@@ -955,7 +955,7 @@ Partial Class Form1
     Friend WithEvents Judges As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Ruth As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Samuels As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewTestamentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OldTestamentContToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChroniclesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EzraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -973,7 +973,7 @@ Partial Class Form1
     Friend WithEvents HoseaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JoelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AmosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NewTestamentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTestamentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ObadiahToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JonahToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MicahToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -314,9 +314,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Hosea through Malachi sit under NewTestamentToolStripMenuItem, whose caption is "Old
-    ''' Testament (cont)". The New Testament menu is NewTestamentToolStripMenuItem1, and the first
-    ''' Old Testament menu is MoreEncyclopediasToolStripMenuItem.
+    ''' Hosea through Malachi sit under OldTestamentContToolStripMenuItem, captioned "Old Testament
+    ''' (cont)".
     ''' </summary>
     Private Sub HoseaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoseaToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/hosea1.html")
