@@ -42,11 +42,11 @@ Partial Class Form1
         Me.SamuelToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SamuelToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
         Me.KingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.KingsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.KingsToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.KingsToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.ChroniclesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ChroniclesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ChroniclesToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ChroniclesToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.EzraToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NehemiahToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EstherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -81,25 +81,25 @@ Partial Class Form1
         Me.ActsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RomansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CorinthiansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CorinthiansToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.CorinthiansToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.CorinthiansToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.GalatiansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EphesiansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PhilippiansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ColossiansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ThessaloniansToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ThessaloniansToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ThessaloniansToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ThessaloniansToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.TimothyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.TimothyToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.TimothyToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.TimothyToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.TitusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PhilemonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HebrewsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.JamesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PeterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PeterToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.PeterToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.PeterToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
         Me.JohnsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.JohnToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.JohnToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
@@ -252,41 +252,41 @@ Partial Class Form1
         '
         'KingsToolStripMenuItem
         '
-        Me.KingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KingsToolStripMenuItem2, Me.KingsToolStripMenuItem3})
+        Me.KingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KingsToolStripMenuItem1, Me.KingsToolStripMenuItem2})
         Me.KingsToolStripMenuItem.Name = "KingsToolStripMenuItem"
         Me.KingsToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.KingsToolStripMenuItem.Text = "Kings"
+        '
+        'KingsToolStripMenuItem1
+        '
+        Me.KingsToolStripMenuItem1.Name = "KingsToolStripMenuItem1"
+        Me.KingsToolStripMenuItem1.Size = New System.Drawing.Size(112, 22)
+        Me.KingsToolStripMenuItem1.Text = "1 Kings"
         '
         'KingsToolStripMenuItem2
         '
         Me.KingsToolStripMenuItem2.Name = "KingsToolStripMenuItem2"
         Me.KingsToolStripMenuItem2.Size = New System.Drawing.Size(112, 22)
-        Me.KingsToolStripMenuItem2.Text = "1 Kings"
-        '
-        'KingsToolStripMenuItem3
-        '
-        Me.KingsToolStripMenuItem3.Name = "KingsToolStripMenuItem3"
-        Me.KingsToolStripMenuItem3.Size = New System.Drawing.Size(112, 22)
-        Me.KingsToolStripMenuItem3.Text = "2 Kings"
+        Me.KingsToolStripMenuItem2.Text = "2 Kings"
         '
         'ChroniclesToolStripMenuItem
         '
-        Me.ChroniclesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChroniclesToolStripMenuItem2, Me.ChroniclesToolStripMenuItem3})
+        Me.ChroniclesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChroniclesToolStripMenuItem1, Me.ChroniclesToolStripMenuItem2})
         Me.ChroniclesToolStripMenuItem.Name = "ChroniclesToolStripMenuItem"
         Me.ChroniclesToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.ChroniclesToolStripMenuItem.Text = "Chronicles"
+        '
+        'ChroniclesToolStripMenuItem1
+        '
+        Me.ChroniclesToolStripMenuItem1.Name = "ChroniclesToolStripMenuItem1"
+        Me.ChroniclesToolStripMenuItem1.Size = New System.Drawing.Size(139, 22)
+        Me.ChroniclesToolStripMenuItem1.Text = "1 Chronicles"
         '
         'ChroniclesToolStripMenuItem2
         '
         Me.ChroniclesToolStripMenuItem2.Name = "ChroniclesToolStripMenuItem2"
         Me.ChroniclesToolStripMenuItem2.Size = New System.Drawing.Size(139, 22)
-        Me.ChroniclesToolStripMenuItem2.Text = "1 Chronicles"
-        '
-        'ChroniclesToolStripMenuItem3
-        '
-        Me.ChroniclesToolStripMenuItem3.Name = "ChroniclesToolStripMenuItem3"
-        Me.ChroniclesToolStripMenuItem3.Size = New System.Drawing.Size(139, 22)
-        Me.ChroniclesToolStripMenuItem3.Text = "2 Chronicles"
+        Me.ChroniclesToolStripMenuItem2.Text = "2 Chronicles"
         '
         'EzraToolStripMenuItem
         '
@@ -490,22 +490,22 @@ Partial Class Form1
         '
         'CorinthiansToolStripMenuItem
         '
-        Me.CorinthiansToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CorinthiansToolStripMenuItem2, Me.CorinthiansToolStripMenuItem4})
+        Me.CorinthiansToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CorinthiansToolStripMenuItem1, Me.CorinthiansToolStripMenuItem2})
         Me.CorinthiansToolStripMenuItem.Name = "CorinthiansToolStripMenuItem"
         Me.CorinthiansToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.CorinthiansToolStripMenuItem.Text = "Corinthians"
+        '
+        'CorinthiansToolStripMenuItem1
+        '
+        Me.CorinthiansToolStripMenuItem1.Name = "CorinthiansToolStripMenuItem1"
+        Me.CorinthiansToolStripMenuItem1.Size = New System.Drawing.Size(144, 22)
+        Me.CorinthiansToolStripMenuItem1.Text = "1 Corinthians"
         '
         'CorinthiansToolStripMenuItem2
         '
         Me.CorinthiansToolStripMenuItem2.Name = "CorinthiansToolStripMenuItem2"
         Me.CorinthiansToolStripMenuItem2.Size = New System.Drawing.Size(144, 22)
-        Me.CorinthiansToolStripMenuItem2.Text = "1 Corinthians"
-        '
-        'CorinthiansToolStripMenuItem4
-        '
-        Me.CorinthiansToolStripMenuItem4.Name = "CorinthiansToolStripMenuItem4"
-        Me.CorinthiansToolStripMenuItem4.Size = New System.Drawing.Size(144, 22)
-        Me.CorinthiansToolStripMenuItem4.Text = "2 Corinthians"
+        Me.CorinthiansToolStripMenuItem2.Text = "2 Corinthians"
         '
         'GalatiansToolStripMenuItem
         '
@@ -533,41 +533,41 @@ Partial Class Form1
         '
         'ThessaloniansToolStripMenuItem
         '
-        Me.ThessaloniansToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThessaloniansToolStripMenuItem2, Me.ThessaloniansToolStripMenuItem3})
+        Me.ThessaloniansToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThessaloniansToolStripMenuItem1, Me.ThessaloniansToolStripMenuItem2})
         Me.ThessaloniansToolStripMenuItem.Name = "ThessaloniansToolStripMenuItem"
         Me.ThessaloniansToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.ThessaloniansToolStripMenuItem.Text = "Thessalonians"
+        '
+        'ThessaloniansToolStripMenuItem1
+        '
+        Me.ThessaloniansToolStripMenuItem1.Name = "ThessaloniansToolStripMenuItem1"
+        Me.ThessaloniansToolStripMenuItem1.Size = New System.Drawing.Size(157, 22)
+        Me.ThessaloniansToolStripMenuItem1.Text = "1 Thessalonians"
         '
         'ThessaloniansToolStripMenuItem2
         '
         Me.ThessaloniansToolStripMenuItem2.Name = "ThessaloniansToolStripMenuItem2"
         Me.ThessaloniansToolStripMenuItem2.Size = New System.Drawing.Size(157, 22)
-        Me.ThessaloniansToolStripMenuItem2.Text = "1 Thessalonians"
-        '
-        'ThessaloniansToolStripMenuItem3
-        '
-        Me.ThessaloniansToolStripMenuItem3.Name = "ThessaloniansToolStripMenuItem3"
-        Me.ThessaloniansToolStripMenuItem3.Size = New System.Drawing.Size(157, 22)
-        Me.ThessaloniansToolStripMenuItem3.Text = "2 Thessalonians"
+        Me.ThessaloniansToolStripMenuItem2.Text = "2 Thessalonians"
         '
         'TimothyToolStripMenuItem
         '
-        Me.TimothyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TimothyToolStripMenuItem2, Me.TimothyToolStripMenuItem3})
+        Me.TimothyToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TimothyToolStripMenuItem1, Me.TimothyToolStripMenuItem2})
         Me.TimothyToolStripMenuItem.Name = "TimothyToolStripMenuItem"
         Me.TimothyToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.TimothyToolStripMenuItem.Text = "Timothys"
+        '
+        'TimothyToolStripMenuItem1
+        '
+        Me.TimothyToolStripMenuItem1.Name = "TimothyToolStripMenuItem1"
+        Me.TimothyToolStripMenuItem1.Size = New System.Drawing.Size(128, 22)
+        Me.TimothyToolStripMenuItem1.Text = "1 Timothy"
         '
         'TimothyToolStripMenuItem2
         '
         Me.TimothyToolStripMenuItem2.Name = "TimothyToolStripMenuItem2"
         Me.TimothyToolStripMenuItem2.Size = New System.Drawing.Size(128, 22)
-        Me.TimothyToolStripMenuItem2.Text = "1 Timothy"
-        '
-        'TimothyToolStripMenuItem3
-        '
-        Me.TimothyToolStripMenuItem3.Name = "TimothyToolStripMenuItem3"
-        Me.TimothyToolStripMenuItem3.Size = New System.Drawing.Size(128, 22)
-        Me.TimothyToolStripMenuItem3.Text = "2 Timothy"
+        Me.TimothyToolStripMenuItem2.Text = "2 Timothy"
         '
         'TitusToolStripMenuItem
         '
@@ -595,22 +595,22 @@ Partial Class Form1
         '
         'PeterToolStripMenuItem
         '
-        Me.PeterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PeterToolStripMenuItem2, Me.PeterToolStripMenuItem3})
+        Me.PeterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PeterToolStripMenuItem1, Me.PeterToolStripMenuItem2})
         Me.PeterToolStripMenuItem.Name = "PeterToolStripMenuItem"
         Me.PeterToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.PeterToolStripMenuItem.Text = "Peters"
+        '
+        'PeterToolStripMenuItem1
+        '
+        Me.PeterToolStripMenuItem1.Name = "PeterToolStripMenuItem1"
+        Me.PeterToolStripMenuItem1.Size = New System.Drawing.Size(110, 22)
+        Me.PeterToolStripMenuItem1.Text = "1 Peter"
         '
         'PeterToolStripMenuItem2
         '
         Me.PeterToolStripMenuItem2.Name = "PeterToolStripMenuItem2"
         Me.PeterToolStripMenuItem2.Size = New System.Drawing.Size(110, 22)
-        Me.PeterToolStripMenuItem2.Text = "1 Peter"
-        '
-        'PeterToolStripMenuItem3
-        '
-        Me.PeterToolStripMenuItem3.Name = "PeterToolStripMenuItem3"
-        Me.PeterToolStripMenuItem3.Size = New System.Drawing.Size(110, 22)
-        Me.PeterToolStripMenuItem3.Text = "2 Peter"
+        Me.PeterToolStripMenuItem2.Text = "2 Peter"
         '
         'JohnsToolStripMenuItem
         '
@@ -988,7 +988,7 @@ Partial Class Form1
     Friend WithEvents ActsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RomansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CorinthiansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CorinthiansToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CorinthiansToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GalatiansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EphesiansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PhilippiansToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1000,8 +1000,8 @@ Partial Class Form1
     Friend WithEvents HebrewsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PeterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PeterToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PeterToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PeterToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JohnsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JohnToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JohnToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
@@ -1010,15 +1010,15 @@ Partial Class Form1
     Friend WithEvents RevelationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SamuelToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SamuelToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KingsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KingsToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KingsToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChroniclesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChroniclesToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ChroniclesToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CorinthiansToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CorinthiansToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThessaloniansToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThessaloniansToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ThessaloniansToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimothyToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TimothyToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TimothyToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LamentationsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HaggaiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ZechariahToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -166,7 +166,7 @@ Public Class Form1
     ''' own short forms, which vary in length: gen1 for Genesis, josh1 for Joshua, hosea1 for Hosea.
     ''' Before adding a book, take its name from the site, not from the menu text.
     ''' </summary>
-    Private Sub GenesisStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Genesis.Click
+    Private Sub GenesisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Genesis.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/gen1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
@@ -209,9 +209,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Books with numbered parts sit in one submenu per name, such as "Samuels" and "Kings". The
-    ''' numeric suffix on the child item does not always match the book number.
-    ''' SamuelToolStripMenuItem1 is 1 Samuel, but KingsToolStripMenuItem2 is 1 Kings and
-    ''' KingsToolStripMenuItem3 is 2 Kings.
+    ''' numeric suffix on each child item is the book number.
     ''' </summary>
     Private Sub SamuelToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SamuelToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1sam1.html")
@@ -223,26 +221,22 @@ Public Class Form1
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub KingsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem2.Click
+    Private Sub KingsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1ki1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub KingsToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem3.Click
+    Private Sub KingsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KingsToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2ki1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    ''' <summary>
-    ''' Chronicles follows Kings: ChroniclesToolStripMenuItem2 opens 1 Chronicles and
-    ''' ChroniclesToolStripMenuItem3 opens 2 Chronicles.
-    ''' </summary>
-    Private Sub ChroniclesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem2.Click
+    Private Sub ChroniclesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1chr1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub ChroniclesToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem3.Click
+    Private Sub ChroniclesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChroniclesToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2chr1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
@@ -393,7 +387,7 @@ Public Class Form1
 
     ''' <summary>
     ''' JohnToolStripMenuItem is the Gospel. The three letters are JohnToolStripMenuItem1 to 3 under
-    ''' the "Johns" submenu, and there the suffix does equal the book number.
+    ''' the "Johns" submenu.
     ''' </summary>
     Private Sub JohnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/john1.html")
@@ -410,16 +404,12 @@ Public Class Form1
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    ''' <summary>
-    ''' The suffixes skip here: CorinthiansToolStripMenuItem2 is 1 Corinthians and
-    ''' CorinthiansToolStripMenuItem4 is 2 Corinthians.
-    ''' </summary>
-    Private Sub CorinthiansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem2.Click
+    Private Sub CorinthiansToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1cor1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub CorinthiansToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem4.Click
+    Private Sub CorinthiansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CorinthiansToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2cor1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
@@ -444,26 +434,22 @@ Public Class Form1
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    ''' <summary>
-    ''' For Thessalonians, Timothy and Peter the suffix is one above the book number. The item
-    ''' ending in 2 opens the first letter and the one ending in 3 opens the second.
-    ''' </summary>
-    Private Sub ThessaloniansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem2.Click
+    Private Sub ThessaloniansToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1th1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub ThessaloniansToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem3.Click
+    Private Sub ThessaloniansToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThessaloniansToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2th1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub TimothyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem2.Click
+    Private Sub TimothyToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1tim1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub TimothyToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem3.Click
+    Private Sub TimothyToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimothyToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2tim1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
@@ -488,20 +474,16 @@ Public Class Form1
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub PeterToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem2.Click
+    Private Sub PeterToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1pet1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    Private Sub PeterToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem3.Click
+    Private Sub PeterToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PeterToolStripMenuItem2.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/2pet1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)
     End Sub
 
-    ''' <summary>
-    ''' Only the Johns submenu pairs suffix with book number: the item ending in 1 opens 1john1, and
-    ''' so on.
-    ''' </summary>
     Private Sub JohnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JohnToolStripMenuItem1.Click
         wWeb.Navigate("http://www.christiananswers.net/bible/1john1.html")
         cboURL.Text = System.Convert.ToString(wWeb.Url)

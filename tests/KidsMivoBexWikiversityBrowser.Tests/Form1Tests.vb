@@ -82,7 +82,7 @@ Public Class Form1Tests
 
     <Test()> _
     Public Sub BibleBookInSubmenuLoadsChapterOne()
-        ClickMenu("KingsToolStripMenuItem2")
+        ClickMenu("KingsToolStripMenuItem1")
         Assert.That(WaitFor(Function() Box.Text = "http://www.christiananswers.net/bible/1ki1.html"), Box.Text)
     End Sub
 
