@@ -23,7 +23,7 @@ End Class
 ''' <summary>
 ''' A proxy for an interface (or for WebBrowser, cast to IWebBrowser) that hands each call to the
 ''' target's public member of the same name and parameter types. A member the target lacks is one that
-''' no job needs: the call does nothing and returns the type's default.
+''' this program does not use: the call does nothing and returns the type's default.
 ''' </summary>
 Public Class Forwarder
     Inherits RealProxy
